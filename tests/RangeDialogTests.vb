@@ -24,6 +24,13 @@ Public Class RangeDialogTests
         Return Global.WindowsApplication1.My.Forms.Form2
     End Function
 
+    Private Shared Sub PressOk(ByVal from As String, ByVal [to] As String, ByVal decrease As String)
+        RangeDialog.TextBox1.Text = from
+        RangeDialog.TextBox2.Text = [to]
+        RangeDialog.TextBox3.Text = decrease
+        RangeDialog.Button1.PerformClick()
+    End Sub
+
     Private Shared Sub AssertInputsEnabled(ByVal main As WindowsApplication1.Form1, ByVal enabled As Boolean)
         For i As Integer = 1 To 7
             Assert.Equal(enabled, main.Controls("TextBox" & i).Enabled)
@@ -53,9 +60,8 @@ Public Class RangeDialogTests
     Public Sub OkListsOneRowPerStepWritesTheStartBackAndCloses()
         Dim main As WindowsApplication1.Form1 = OpenRangeDialog(Example, 1)
         Dim range As WindowsApplication1.Form2 = RangeDialog()
-        range.TextBox1.Text = "10"
 
-        range.Button1.PerformClick()
+        PressOk("10", "1", "1")
 
         Assert.Equal(10, main.ListBox1.Items.Count)
         Assert.Equal("10 year civiliztion= 100 civilization in our galaxy", main.ListBox1.Items(0))
@@ -75,11 +81,8 @@ Public Class RangeDialogTests
     <InlineData(7, 1, "1 star/year= 2.34375 civilization in our galaxy")>
     Public Sub OkSweepsTheChosenFactorAndWritesItsOwnBox(ByVal radio As Integer, ByVal box As Integer, ByVal row As String)
         Dim main As WindowsApplication1.Form1 = OpenRangeDialog(Factors, radio)
-        RangeDialog.TextBox1.Text = "1"
-        RangeDialog.TextBox2.Text = "1"
-        RangeDialog.TextBox3.Text = "1"
 
-        RangeDialog.Button1.PerformClick()
+        PressOk("1", "1", "1")
 
         Assert.Equal(New Object() {row}, main.ListBox1.Items.Cast(Of Object)().ToArray())
         Assert.Equal("1", main.Controls("TextBox" & box).Text)
@@ -96,11 +99,8 @@ Public Class RangeDialogTests
     Public Sub OkRejectsARangeThatBreaksTheRules(ByVal radio As Integer, ByVal from As String, ByVal [to] As String, ByVal decrease As String)
         Dim main As WindowsApplication1.Form1 = OpenRangeDialog(Factors, radio)
         main.ListBox1.Items.Add("an earlier row")
-        RangeDialog.TextBox1.Text = from
-        RangeDialog.TextBox2.Text = [to]
-        RangeDialog.TextBox3.Text = decrease
 
-        RangeDialog.Button1.PerformClick()
+        PressOk(from, [to], decrease)
 
         Assert.Equal("error", main.TextBox8.Text)
         Assert.Empty(main.ListBox1.Items)
@@ -110,9 +110,8 @@ Public Class RangeDialogTests
     Public Sub OkWithAValueThatIsNotANumberKeepsTheDialogOpen()
         Dim main As WindowsApplication1.Form1 = OpenRangeDialog(Factors, 1)
         Dim range As WindowsApplication1.Form2 = RangeDialog()
-        range.TextBox1.Text = ""
 
-        range.Button1.PerformClick()
+        PressOk("", "1", "1")
 
         Assert.Equal("error", main.TextBox8.Text)
         Assert.True(range.Visible)
