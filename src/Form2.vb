@@ -43,10 +43,9 @@ Public Class Form2
         ' RadioButton1 pairs with Form1.TextBox7 and RadioButton7 with Form1.TextBox1; buttons 2
         ' to 6 pair with the text box of the same number.
         If Form1.RadioButton1.Checked = True Then
-            ' Or on these Doubles works on their values rounded to whole numbers, so the test is
-            ' negative only when one of them rounds below zero. b2 > b1 is rejected because the
-            ' loop only counts down.
-            If (b1 Or b2 Or b3) < 0 Or b2 > b1 Then
+            ' A negative value or a decrease that is not above zero is rejected, as is b2 > b1,
+            ' because the loop only counts down.
+            If b1 < 0 Or b2 < 0 Or b3 <= 0 Or b2 > b1 Then
                 Form1.TextBox8.Text = "error"
             Else
                 ' The start value is written back to the main window's field for the chosen
@@ -68,7 +67,7 @@ Public Class Form2
         ElseIf Form1.RadioButton2.Checked = True Then
 
             ' This factor is a fraction, so a start above 1 is rejected.
-            If b1 > 1 Or (b1 Or b2 Or b3) < 0 Or b2 > b1 Then
+            If b1 > 1 Or b1 < 0 Or b2 < 0 Or b3 <= 0 Or b2 > b1 Then
                 Form1.TextBox8.Text = "error"
             Else
                 Form1.TextBox2.Text = b1
@@ -84,7 +83,7 @@ Public Class Form2
 
         ElseIf Form1.RadioButton3.Checked = True Then
             ' A start above 5 is rejected for this factor.
-            If b1 > 5 Or (b1 Or b2 Or b3) < 0 Or b2 > b1 Then
+            If b1 > 5 Or b1 < 0 Or b2 < 0 Or b3 <= 0 Or b2 > b1 Then
                 Form1.TextBox8.Text = "error"
             Else
                 Form1.TextBox3.Text = b1
@@ -99,7 +98,7 @@ Public Class Form2
             End If
 
         ElseIf Form1.RadioButton4.Checked = True Then
-            If b1 > 1 Or (b1 Or b2 Or b3) < 0 Or b2 > b1 Then
+            If b1 > 1 Or b1 < 0 Or b2 < 0 Or b3 <= 0 Or b2 > b1 Then
                 Form1.TextBox8.Text = "error"
             Else
                 Form1.TextBox4.Text = b1
@@ -114,7 +113,7 @@ Public Class Form2
             End If
 
         ElseIf Form1.RadioButton5.Checked = True Then
-            If b1 > 1 Or (b1 Or b2 Or b3) < 0 Or b2 > b1 Then
+            If b1 > 1 Or b1 < 0 Or b2 < 0 Or b3 <= 0 Or b2 > b1 Then
                 Form1.TextBox8.Text = "error"
             Else
                 Form1.TextBox5.Text = b1
@@ -129,7 +128,7 @@ Public Class Form2
             End If
 
         ElseIf Form1.RadioButton6.Checked = True Then
-            If b1 > 1 Or (b1 Or b2 Or b3) < 0 Or b2 > b1 Then
+            If b1 > 1 Or b1 < 0 Or b2 < 0 Or b3 <= 0 Or b2 > b1 Then
                 Form1.TextBox8.Text = "error"
             Else
                 Form1.TextBox6.Text = b1
@@ -145,7 +144,7 @@ Public Class Form2
 
         ElseIf Form1.RadioButton7.Checked = True Then
 
-            If (b1 Or b2 Or b3) < 0 Or b2 > b1 Then
+            If b1 < 0 Or b2 < 0 Or b3 <= 0 Or b2 > b1 Then
                 Form1.TextBox8.Text = "error"
             Else
                 Form1.TextBox1.Text = b1
@@ -176,7 +175,7 @@ Public Class Form2
 
         I = 1
         While I <= 7 'deselect the radiobutton 7 rb1 to rb7
-            ' The main window's inputs stay locked while this dialog is open; Button1_Click
+            ' The main window's inputs stay locked while this dialog is open; closing it
             ' enables them again.
             Form1.Controls("TextBox" & I).Enabled = False
             Form1.Controls("Radiobutton" & I).Enabled = False
@@ -231,5 +230,17 @@ Public Class Form2
         ElseIf Form1.RadioButton7.Checked = True Then
             Label4.Text = "average rate of star formation per year in our galaxy "
         End If
+    End Sub
+
+    Private Sub Form2_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim I As Integer
+
+        I = 1
+        While I <= 7 'enable the main window's inputs again, however the dialog is closed
+            Form1.Controls("TextBox" & I).Enabled = True
+            Form1.Controls("Radiobutton" & I).Enabled = True
+            I += 1
+        End While
+        Form1.CheckBox1.Enabled = True
     End Sub
 End Class

@@ -96,6 +96,7 @@ Public Class RangeDialogTests
     <InlineData(5, "2", "0.1", "0.1")>
     <InlineData(6, "2", "0.1", "0.1")>
     <InlineData(3, "6", "1", "0.1")>
+    <InlineData(1, "10", "1", "0")>
     Public Sub OkRejectsARangeThatBreaksTheRules(ByVal radio As Integer, ByVal from As String, ByVal [to] As String, ByVal decrease As String)
         Dim main As WindowsApplication1.Form1 = OpenRangeDialog(Factors, radio)
         main.ListBox1.Items.Add("an earlier row")
@@ -107,7 +108,7 @@ Public Class RangeDialogTests
     End Sub
 
     <Fact>
-    Public Sub OkWithAValueThatIsNotANumberKeepsTheDialogOpen()
+    Public Sub OkWithAValueThatIsNotANumberKeepsTheDialogOpenUntilItIsClosed()
         Dim main As WindowsApplication1.Form1 = OpenRangeDialog(Factors, 1)
         Dim range As WindowsApplication1.Form2 = RangeDialog()
 
@@ -116,5 +117,9 @@ Public Class RangeDialogTests
         Assert.Equal("error", main.TextBox8.Text)
         Assert.True(range.Visible)
         AssertInputsEnabled(main, False)
+
+        range.Close()
+
+        AssertInputsEnabled(main, True)
     End Sub
 End Class
