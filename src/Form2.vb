@@ -28,18 +28,6 @@ Public Class Form2
         b2 = TextBox2.Text 'end value
         b3 = TextBox3.Text 'decrease by
 
-        Dim Int As Integer
-        Int = 1
-
-        ' Undoes the disabling done in Form2_Load. The controls are looked up by name at run time,
-        ' so Form1 must keep controls named TextBox1 to TextBox7 and Radiobutton1 to Radiobutton7.
-        While Int <= 7
-            Form1.Controls("TextBox" & Int).Enabled = True
-            Form1.Controls("Radiobutton" & Int).Enabled = True
-            Int += 1
-        End While
-        Form1.CheckBox1.Enabled = True
-
         ' RadioButton1 pairs with Form1.TextBox7 and RadioButton7 with Form1.TextBox1; buttons 2
         ' to 6 pair with the text box of the same number.
         If Form1.RadioButton1.Checked = True Then
@@ -233,13 +221,15 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Dim I As Integer
+        Dim Int As Integer
+        Int = 1
 
-        I = 1
-        While I <= 7 'enable the main window's inputs again, however the dialog is closed
-            Form1.Controls("TextBox" & I).Enabled = True
-            Form1.Controls("Radiobutton" & I).Enabled = True
-            I += 1
+        ' Undoes the disabling done in Form2_Load. The controls are looked up by name at run time,
+        ' so Form1 must keep controls named TextBox1 to TextBox7 and Radiobutton1 to Radiobutton7.
+        While Int <= 7
+            Form1.Controls("TextBox" & Int).Enabled = True
+            Form1.Controls("Radiobutton" & Int).Enabled = True
+            Int += 1
         End While
         Form1.CheckBox1.Enabled = True
     End Sub
