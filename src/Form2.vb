@@ -21,8 +21,8 @@ Public Class Form2
         a2 = Form1.TextBox6.Text 'The fraction of civilizations that develop technology
         a1 = Form1.TextBox1.Text 'The average rate of star formation per year in our galaxy
 
-        Dim Ocurruns As String        ' the string message
-        Dim Resultter As Double       ' the result of N
+        Dim Message As String        ' the string message
+        Dim Result As Double         ' the result of N
 
         b1 = TextBox1.Text 'start value
         b2 = TextBox2.Text 'end value
@@ -45,10 +45,10 @@ Public Class Form2
 
                     ' Product of all seven factors; only the loop variable changes from row to
                     ' row. Example: 10 stars per year, 0.5, 2, 1, 1, 1 and 100 years give 1000.
-                    Resultter = a1 * a6 * a5 * a4 * a3 * a2 * a7
-                    Ocurruns = " civilization in our galaxy"
+                    Result = a1 * a6 * a5 * a4 * a3 * a2 * a7
+                    Message = " civilization in our galaxy"
 
-                    Form1.ListBox1.Items.Add(a7 & " year civiliztion= " & Resultter & Ocurruns)
+                    Form1.ListBox1.Items.Add(a7 & " year civiliztion= " & Result & Message)
 
                 Next a7
             End If
@@ -61,10 +61,10 @@ Public Class Form2
                 Form1.TextBox2.Text = b1
                 For a6 = b1 To b2 Step -b3
 
-                    Resultter = a1 * a6 * a5 * a4 * a3 * a2 * a7
-                    Ocurruns = " civilization in our galaxy"
+                    Result = a1 * a6 * a5 * a4 * a3 * a2 * a7
+                    Message = " civilization in our galaxy"
 
-                    Form1.ListBox1.Items.Add(a6 & " Fraction of planets= " & Resultter & Ocurruns)
+                    Form1.ListBox1.Items.Add(a6 & " Fraction of planets= " & Result & Message)
 
                 Next a6
             End If
@@ -77,10 +77,10 @@ Public Class Form2
                 Form1.TextBox3.Text = b1
                 For a5 = b1 To b2 Step -b3
 
-                    Resultter = a1 * a6 * a5 * a4 * a3 * a2 * a7
-                    Ocurruns = " civilization in our galaxy"
+                    Result = a1 * a6 * a5 * a4 * a3 * a2 * a7
+                    Message = " civilization in our galaxy"
 
-                    Form1.ListBox1.Items.Add(a5 & " Avg Planets support life= " & Resultter & Ocurruns)
+                    Form1.ListBox1.Items.Add(a5 & " Avg Planets support life= " & Result & Message)
 
                 Next a5
             End If
@@ -92,10 +92,10 @@ Public Class Form2
                 Form1.TextBox4.Text = b1
                 For a4 = b1 To b2 Step -b3
 
-                    Resultter = a1 * a6 * a5 * a4 * a3 * a2 * a7
-                    Ocurruns = " civilization in our galaxy"
+                    Result = a1 * a6 * a5 * a4 * a3 * a2 * a7
+                    Message = " civilization in our galaxy"
 
-                    Form1.ListBox1.Items.Add(a4 & " Fraction of develop life= " & Resultter & Ocurruns)
+                    Form1.ListBox1.Items.Add(a4 & " Fraction of develop life= " & Result & Message)
 
                 Next a4
             End If
@@ -107,10 +107,10 @@ Public Class Form2
                 Form1.TextBox5.Text = b1
                 For a3 = b1 To b2 Step -b3
 
-                    Resultter = a1 * a6 * a5 * a4 * a3 * a2 * a7
-                    Ocurruns = " civilization in our galaxy"
+                    Result = a1 * a6 * a5 * a4 * a3 * a2 * a7
+                    Message = " civilization in our galaxy"
 
-                    Form1.ListBox1.Items.Add(a3 & " Frac of plnts with itlgt life= " & Resultter & Ocurruns)
+                    Form1.ListBox1.Items.Add(a3 & " Frac of plnts with itlgt life= " & Result & Message)
 
                 Next a3
             End If
@@ -122,10 +122,10 @@ Public Class Form2
                 Form1.TextBox6.Text = b1
                 For a2 = b1 To b2 Step -b3
 
-                    Resultter = a1 * a6 * a5 * a4 * a3 * a2 * a7
-                    Ocurruns = " civilization in our galaxy"
+                    Result = a1 * a6 * a5 * a4 * a3 * a2 * a7
+                    Message = " civilization in our galaxy"
 
-                    Form1.ListBox1.Items.Add(a2 & " Fraction civilitn with tech= " & Resultter & Ocurruns)
+                    Form1.ListBox1.Items.Add(a2 & " Fraction civilitn with tech= " & Result & Message)
 
                 Next a2
             End If
@@ -138,10 +138,10 @@ Public Class Form2
                 Form1.TextBox1.Text = b1
                 For a1 = b1 To b2 Step -b3
 
-                    Resultter = a1 * a6 * a5 * a4 * a3 * a2 * a7
-                    Ocurruns = " civilization in our galaxy"
+                    Result = a1 * a6 * a5 * a4 * a3 * a2 * a7
+                    Message = " civilization in our galaxy"
 
-                    Form1.ListBox1.Items.Add(a1 & " star/year= " & Resultter & Ocurruns)
+                    Form1.ListBox1.Items.Add(a1 & " star/year= " & Result & Message)
 
                 Next a1
             End If
